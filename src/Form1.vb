@@ -2,7 +2,7 @@ Imports RG.Functions
 Imports Tools
 
 Public Class Form1
-    Dim ws As New ServicioWeb.wsSiMGA, TotalActualizaciones As Integer, ActualizacionesProcesadas As Integer
+    Dim TotalActualizaciones As Integer, ActualizacionesProcesadas As Integer
     Dim ex, ey, ex1, ey1 As Integer, Arrastre As Boolean
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -24,6 +24,7 @@ Public Class Form1
                 ta.Internet = r.Internet
                 Archivos.Add(ta)
             Next
+            ListaRutas = Archivos
 
             Dim totArchivos As Integer = 0
             Dim actualizaciones = ws.ObtenerActualizaciones()

@@ -10,6 +10,7 @@ Public Class usrArchivo
     Private CantidadActualizaciones As Integer
     Dim ActualizacionActual As Integer
     Dim Trabajando As Boolean
+    Dim Descargando As Boolean
     Public Sub Iniciar()
         ProgressBar1.Visible = True
         Label2.Text = ""
