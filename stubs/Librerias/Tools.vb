@@ -6,8 +6,9 @@ Namespace Tools
         ''' Servidores (comma-separated) of the program's config, when present, replaces servidores.
         ''' </summary>
         Public Shared Function ValidaServicios(ByVal ws As System.Web.Services.Protocols.SoapHttpClientProtocol, ByVal ruta As String, ByVal servidores As String()) As Boolean
-            Dim config = System.Configuration.ConfigurationManager.AppSettings("Servidores")
-            If Not String.IsNullOrEmpty(config) Then servidores = config.Split(","c)
+            ' Opened from the file: under Mono, AppSettings reads nothing once a web service proxy exists.
+            Dim config = System.Configuration.ConfigurationManager.OpenExeConfiguration(System.Configuration.ConfigurationUserLevel.None).AppSettings.Settings("Servidores")
+            If config IsNot Nothing Then servidores = config.Value.Split(","c)
             For Each servidor In servidores
                 ws.Url = "http://" & servidor.Trim & ruta
                 Try
