@@ -31,6 +31,11 @@ Public Class Form1
             For Each t In actualizaciones
                 panelArchivos.RowStyles.Add(New RowStyle(SizeType.AutoSize))
                 totArchivos += 1
+                Dim usr As New usrArchivo
+                usr.ListaActualizaciones = {t}
+                AddHandler usr.Completa, AddressOf ActCompleta
+                panelArchivos.Controls.Add(usr, 0, totArchivos)
+                usr.Iniciar()
                 TotalActualizaciones += 1
                 System.Threading.Thread.Sleep(500)
             Next

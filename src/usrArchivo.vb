@@ -4,6 +4,7 @@ Public Class usrArchivo
 
 
     Public Property ListaActualizaciones As ServicioWeb.Actualizacion()
+    Public Event Completa(ByVal Sender As Object)
 
     Private ActualizacionesProcesadas As Integer
     Private ActualizacionesProcesando As Integer
@@ -32,6 +33,7 @@ Public Class usrArchivo
             Label3.Text = ""
             Label2.Text = ""
             Label1.Text = "Actualizaciones Listas"
+            RaiseEvent Completa(Me)
         End If
 
     End Sub
@@ -73,6 +75,7 @@ Public Class usrArchivo
             Label3.Text = ""
             Label2.Text = ""
             Label1.Text = "Actualizaciones Listas"
+            RaiseEvent Completa(Me)
         End If
 
 
