@@ -152,24 +152,23 @@ Public Class Servicio
         End SyncLock
     End Function
 
-    ' Pending on the machine: not installed and not failed.
-    Public Function ObtenerActualizacionesV2(Maquina As String) As Actualizacion() Implements IwsSiMGA.ObtenerActualizacionesV2
+    ' Every update with its state on the machine.
+    Private Function DeLaMaquina(maquina As String) As Actualizacion()
         SyncLock candado
             Dim doc = Leer()
             Return doc.Root.Elements("Actualizaciones").Elements("Actualizacion").
-                Select(Function(a) Crear(a, BuscarEstado(doc, Texto(a, "MD5"), Maquina, Texto(a, "Tipo")))).
-                Where(Function(x) Not x.Instalado AndAlso Not x.Errores).ToArray()
+                Select(Function(a) Crear(a, BuscarEstado(doc, Texto(a, "MD5"), maquina, Texto(a, "Tipo")))).ToArray()
         End SyncLock
+    End Function
+
+    ' Pending on the machine: not installed and not failed.
+    Public Function ObtenerActualizacionesV2(Maquina As String) As Actualizacion() Implements IwsSiMGA.ObtenerActualizacionesV2
+        Return DeLaMaquina(Maquina).Where(Function(x) Not x.Instalado AndAlso Not x.Errores).ToArray()
     End Function
 
     ' Processed on the machine: installed or failed.
     Public Function ObtenerActualizacionesHist(Maquina As String) As Actualizacion() Implements IwsSiMGA.ObtenerActualizacionesHist
-        SyncLock candado
-            Dim doc = Leer()
-            Return doc.Root.Elements("Actualizaciones").Elements("Actualizacion").
-                Select(Function(a) Crear(a, BuscarEstado(doc, Texto(a, "MD5"), Maquina, Texto(a, "Tipo")))).
-                Where(Function(x) x.Instalado OrElse x.Errores).ToArray()
-        End SyncLock
+        Return DeLaMaquina(Maquina).Where(Function(x) x.Instalado OrElse x.Errores).ToArray()
     End Function
 
     Public Function ValidaProcesado(MD5 As String, Maquina As String, Tipo As String) As Boolean Implements IwsSiMGA.ValidaProcesado
