@@ -6,8 +6,8 @@ Public Class Form1
     Dim ex, ey, ex1, ey1 As Integer, Arrastre As Boolean
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The check sits outside the Try so a failed connection is not swallowed by the empty
-        ' Catch below.
+        ' The check sits outside the Try so a failed connection ends the start-up, where a later
+        ' failure is logged by the Catch below and the application is still launched.
         If Not (Tools.Tools.ValidaServicios(ws, "/wsSiMGA/wsSimga.asmx", New String() {"172.20.2.7", "172.20.2.44"})) Then
             Throw New Exception("No se pudo conectar con el servicio web")
         End If
@@ -45,7 +45,8 @@ Public Class Form1
             Timer1.Enabled = True
             Me.panelArchivos.Visible = True
         Catch ex As Exception
-
+            ActErronea(ex.Message)
+            Timer1.Enabled = True
         End Try
     End Sub
 

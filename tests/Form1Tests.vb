@@ -48,6 +48,17 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub UnFalloDelServicioAlCargarQuedaEnElLogYCierra()
+        Using s As New Servicio(<Actualizaciones/>)
+            File.Delete(s.ArchivoDatos)
+            Dim f As New Form1
+            f.Show()
+            Assert.True(Servicio.Espera(Function() f.IsDisposed))
+            Assert.Contains("[LogUpdate] Error #600:", File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "UpdateSystem.log")))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SinServicioNoCarga()
         ' Mono's Show reports an exception of Load without passing it on, so Load is raised directly.
         Dim f As New Form1
