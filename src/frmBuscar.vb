@@ -55,6 +55,16 @@ Public Class frmBuscar
         ListaActs = ws.ObtenerActualizacionesV2(My.Computer.Name)
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        ' A failed search is reported and BUSCAR is offered again.
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message)
+            Button1.Image = Nothing
+            Button1.BackColor = Color.ForestGreen
+            Button1.ForeColor = Color.White
+            Button1.Text = "BUSCAR"
+            Button1.FlatAppearance.MouseOverBackColor = Color.Empty
+            Exit Sub
+        End If
         Button1.Visible = False
         Panel1.Visible = False
         ListView1.Visible = True

@@ -77,7 +77,12 @@ Public Class usrArchivo
             Label1.Text = "Actualizaciones Listas"
             RaiseEvent Completa(Me)
         End If
-
+        ' A failure that clsDescarga does not report itself, such as the service not answering, is
+        ' logged and left in the row.
+        If e.Error IsNot Nothing Then
+            Functions.FLogs.Escribe("Error #600:" & e.Error.Message, Functions.FLogs.TipoLogEnum.Error)
+            Label2.Text = e.Error.Message
+        End If
 
     End Sub
     Private Sub ConsultarActualizaciones()

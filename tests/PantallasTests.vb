@@ -55,6 +55,34 @@ Public Class PantallasTests
     End Sub
 
     <Fact>
+    Public Sub SinRespuestaDelServicioAvisaYDejaBuscarDeNuevo()
+        Using s As New Servicio(<Actualizaciones>
+                                    <Actualizacion Nombre="uno.txt" RutaLocal="x" MD5=<%= MD5Uno %> Tipo="1" Critico="true"/>
+                                </Actualizaciones>)
+            Dim f As New frmBuscar With {.Buscar = True}
+            f.Show()
+            File.Move(s.ArchivoDatos, s.ArchivoDatos & ".fuera")
+            f.Button1.PerformClick()
+            Assert.Single(Servicio.EsperaMensajes(1))
+            Assert.Equal({True, False}, {f.Button1.Visible, f.ListView1.Visible})
+
+            File.Move(s.ArchivoDatos & ".fuera", s.ArchivoDatos)
+            f.Button1.PerformClick()
+            Assert.True(Servicio.Espera(Function() f.ListView1.Items.Count = 1))
+
+            ' The service stops answering before the install.
+            File.Move(s.ArchivoDatos, s.ArchivoDatos & ".fuera")
+            f.ListView1.Items(0).Checked = True
+            f.Button2.PerformClick()
+            Dim usr = CType(f.DescargasPanel.Controls(0), usrArchivo)
+            Assert.True(Servicio.Espera(Function() usr.Label1.Text = "Actualizaciones Listas"))
+            Assert.NotEmpty(usr.Label2.Text)
+            Assert.Contains("Error #600:" & usr.Label2.Text, File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "UpdateSystem.log")))
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub HistorialPorGruposYReinstalaLaMarcada()
         Using s As New Servicio(<Actualizaciones>
                                     <Actualizacion Nombre="uno.txt" RutaLocal="x" MD5=<%= MD5Uno %> Tipo="1" Critico="true"/>

@@ -61,4 +61,22 @@ Public Class Servicio
         Loop
         Return hecho()
     End Function
+
+    ''' <summary>
+    ''' Pumps the UI until the program has shown cuantos message boxes, closing each, and gives
+    ''' their texts (kept by Mono's message box form in msgbox_text).
+    ''' </summary>
+    Public Shared Function EsperaMensajes(ByVal cuantos As Integer) As List(Of String)
+        Dim textos As New List(Of String)
+        Using t As New Timer With {.Interval = 100, .Enabled = True}
+            AddHandler t.Tick, Sub()
+                                   For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToArray
+                                       textos.Add(CStr(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)))
+                                       f.Close()
+                                   Next
+                               End Sub
+            Espera(Function() textos.Count >= cuantos)
+        End Using
+        Return textos
+    End Function
 End Class
