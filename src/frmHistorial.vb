@@ -29,6 +29,7 @@ Public Class frmHistorial
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Error IsNot Nothing Then MsgBox(e.Error.Message)
         ListView1.Visible = True
         Button2.Visible = True
 
@@ -36,8 +37,8 @@ Public Class frmHistorial
         ListView1.Groups("Errores").Items.Clear()
         ListView1.Items.Clear()
 
-        ' With no entries the list stays empty and the button keeps its current state, which is
-        ' disabled on first load.
+        ' With no entries the list stays empty and the button keeps its state (disabled on first
+        ' load), but not the busy caption of a reinstall, which is cleared below.
         If ListaActs IsNot Nothing Then
             If ListaActs.Length > 0 Then
                 Button2.Text = "REINSTALAR"
@@ -68,6 +69,8 @@ Public Class frmHistorial
                 Next
             End If
         End If
+        Button2.Text = "REINSTALAR"
+        Button2.Image = Nothing
 
     End Sub
 
@@ -99,6 +102,7 @@ Public Class frmHistorial
     End Sub
 
     Private Sub BackgroundWorker2_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker2.RunWorkerCompleted
+        If e.Error IsNot Nothing Then MsgBox(e.Error.Message)
         ' Cleared before reloading, so a failed fetch leaves an empty list rather than the old
         ' entries.
         ListaActs = Nothing

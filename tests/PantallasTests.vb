@@ -109,4 +109,24 @@ Public Class PantallasTests
             f.Close()
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SinRespuestaDelServicioReinstalarYRecargarAvisan()
+        Using s As New Servicio(<Actualizaciones>
+                                    <Actualizacion Nombre="uno.txt" RutaLocal="x" MD5=<%= MD5Uno %> Tipo="1" Critico="true"/>
+                                </Actualizaciones>,
+                                <Estados>
+                                    <Estado MD5=<%= MD5Uno %> Maquina=<%= My.Computer.Name %> Tipo="1" Procesando="true" Descargado="true" Instalado="true" Errores="false" DescErrores=""/>
+                                </Estados>)
+            Dim f As New frmHistorial
+            f.Show()
+            Assert.True(Servicio.Espera(Function() f.ListView1.Items.Count = 1))
+            File.Move(s.ArchivoDatos, s.ArchivoDatos & ".fuera")
+            f.ListView1.Items(0).Checked = True
+            f.Button2.PerformClick()
+            Assert.Equal(2, Servicio.EsperaMensajes(2).Count)
+            Assert.Empty(f.ListView1.Items)
+            f.Close()
+        End Using
+    End Sub
 End Class
