@@ -63,7 +63,7 @@ Public Class PantallasTests
             f.Show()
             File.Move(s.ArchivoDatos, s.ArchivoDatos & ".fuera")
             f.Button1.PerformClick()
-            Assert.Single(Servicio.EsperaMensajes(1))
+            Assert.Equal(1, Servicio.EsperaMensajes(1))
             Assert.Equal({True, False}, {f.Button1.Visible, f.ListView1.Visible})
 
             File.Move(s.ArchivoDatos & ".fuera", s.ArchivoDatos)
@@ -124,7 +124,7 @@ Public Class PantallasTests
             File.Move(s.ArchivoDatos, s.ArchivoDatos & ".fuera")
             f.ListView1.Items(0).Checked = True
             f.Button2.PerformClick()
-            Assert.Equal(2, Servicio.EsperaMensajes(2).Count)
+            Assert.Equal(2, Servicio.EsperaMensajes(2))
             Assert.Empty(f.ListView1.Items)
             f.Close()
         End Using

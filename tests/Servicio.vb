@@ -63,20 +63,20 @@ Public Class Servicio
     End Function
 
     ''' <summary>
-    ''' Pumps the UI until the program has shown cuantos message boxes, closing each, and gives
-    ''' their texts (kept by Mono's message box form in msgbox_text).
+    ''' Pumps the UI until the program has shown cuantos message boxes, closing each, and gives how
+    ''' many it showed.
     ''' </summary>
-    Public Shared Function EsperaMensajes(ByVal cuantos As Integer) As List(Of String)
-        Dim textos As New List(Of String)
+    Public Shared Function EsperaMensajes(ByVal cuantos As Integer) As Integer
+        Dim vistos As Integer
         Using t As New Timer With {.Interval = 100, .Enabled = True}
             AddHandler t.Tick, Sub()
                                    For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToArray
-                                       textos.Add(CStr(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)))
+                                       vistos += 1
                                        f.Close()
                                    Next
                                End Sub
-            Espera(Function() textos.Count >= cuantos)
+            Espera(Function() vistos >= cuantos)
         End Using
-        Return textos
+        Return vistos
     End Function
 End Class
