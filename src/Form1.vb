@@ -3,7 +3,7 @@ Imports Tools
 
 Public Class Form1
     Dim TotalActualizaciones As Integer, ActualizacionesProcesadas As Integer
-    Dim ex, ey, ex1, ey1 As Integer, Arrastre As Boolean
+    Dim ArrastreX, ArrastreY As Integer, Arrastre As Boolean
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The check sits outside the Try so a failed connection ends the start-up, where a later
@@ -88,24 +88,22 @@ Public Class Form1
         Continua()
     End Sub
 
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label1.MouseDown
-        ex = e.X
-        ey = e.Y
+    Private Sub Label1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label1.MouseDown
+        ArrastreX = e.X
+        ArrastreY = e.Y
         Arrastre = True
     End Sub
 
-    Private Sub Form1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label1.MouseUp
+    Private Sub Label1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label1.MouseUp
         Arrastre = False
     End Sub
 
-    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label1.MouseMove
+    Private Sub Label1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label1.MouseMove
         If Arrastre Then
-            ex1 = e.X
-            ey1 = e.Y
             ' The mouse position is relative to Label1, which moves with the form, so each move
             ' shifts the form by the offset from the press point. For example, pressed at X=100
             ' and moved to X=112, the form moves 12 pixels right.
-            Me.Location = New System.Drawing.Point(Me.Location.X + (ex1 - ex), Me.Location.Y + (ey1 - ey))
+            Me.Location = New System.Drawing.Point(Me.Location.X + (e.X - ArrastreX), Me.Location.Y + (e.Y - ArrastreY))
         End If
     End Sub
 End Class
