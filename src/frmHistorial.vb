@@ -41,8 +41,6 @@ Public Class frmHistorial
         ' load), but not the busy caption of a reinstall, which is cleared below.
         If ListaActs IsNot Nothing Then
             If ListaActs.Length > 0 Then
-                Button2.Text = "REINSTALAR"
-                Button2.Image = Nothing
                 Button2.ForeColor = Color.White
                 Button2.Enabled = True
                 Button2.BackColor = Color.ForestGreen
